@@ -49,4 +49,32 @@ Public Class FormTests
             info.Close()
         End Using
     End Sub
+
+    <Theory>
+    <InlineData("Hibernar", "Activar (admin)", "powercfg.exe /hibernate on")>
+    <InlineData("Hibernar", "Desactivar (admin)", "powercfg.exe /hibernate off")>
+    <InlineData("Energia", "Apagar", "shutdown /s /t 0")>
+    <InlineData("Energia", "Reiniciar", "shutdown /r /t 0")>
+    <InlineData("Energia", "Cerrar Seccion", "shutdown /l")>
+    <InlineData("Energia", "Hibernar", "shutdown /h")>
+    <InlineData("RAM", "Limpieza normal", "EmptyStandbyList.exe modifiedpagelist", "EmptyStandbyList.exe standbylist")>
+    <InlineData("RAM", "Limpieza Avanzada", "EmptyStandbyList.exe workingsets")>
+    <InlineData("RAM", "Limpieza Completa", "EmptyStandbyList.exe workingsets", "EmptyStandbyList.exe modifiedpagelist")>
+    Public Sub MenuItemRunsItsCommands(menu As String, item As String, ParamArray commands As String())
+        ' Without the stand-ins first on PATH, these items would run the machine's own commands.
+        Dim firstOnPath = Environment.GetEnvironmentVariable("PATH").Split(Path.PathSeparator)(0)
+        Assert.True(File.Exists(Path.Combine(firstOnPath, "shutdown")) AndAlso Path.GetFileName(firstOnPath) = "stubs", "stubs/ must be first on PATH")
+        Dim log = Path.GetTempFileName()
+        Environment.SetEnvironmentVariable("OPTIMIZADOR_STUBS_LOG", log)
+        Try
+            Using main As New Form1()
+                MenuItem(main, menu, item).PerformClick()
+                ' Shell does not wait, and two commands may finish in any order.
+                Pump(Function() File.ReadAllLines(log).Length >= commands.Length)
+                Assert.Equal(commands.OrderBy(Function(c) c), File.ReadAllLines(log).OrderBy(Function(c) c))
+            End Using
+        Finally
+            File.Delete(log)
+        End Try
+    End Sub
 End Class
