@@ -60,6 +60,7 @@ Public Class Form1
         Dim objeto = "cmd.exe"
         Shell("EmptyStandbyList.exe workingsets", 2)
         Shell("EmptyStandbyList.exe modifiedpagelist", 2)
+        Shell("EmptyStandbyList.exe standbylist", 2)
     End Sub
 
     Private Sub InfoPcToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles InfoPcToolStripMenuItem.Click

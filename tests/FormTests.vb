@@ -59,7 +59,7 @@ Public Class FormTests
     <InlineData("Energia", "Hibernar", "shutdown /h")>
     <InlineData("RAM", "Limpieza normal", "EmptyStandbyList.exe modifiedpagelist", "EmptyStandbyList.exe standbylist")>
     <InlineData("RAM", "Limpieza Avanzada", "EmptyStandbyList.exe workingsets")>
-    <InlineData("RAM", "Limpieza Completa", "EmptyStandbyList.exe workingsets", "EmptyStandbyList.exe modifiedpagelist")>
+    <InlineData("RAM", "Limpieza Completa", "EmptyStandbyList.exe workingsets", "EmptyStandbyList.exe modifiedpagelist", "EmptyStandbyList.exe standbylist")>
     Public Sub MenuItemRunsItsCommands(menu As String, item As String, ParamArray commands As String())
         ' Without the stand-ins first on PATH, these items would run the machine's own commands.
         Dim firstOnPath = Environment.GetEnvironmentVariable("PATH").Split(Path.PathSeparator)(0)
