@@ -32,9 +32,8 @@ Public Class Form2
         extraersys = Mid(cadena, 1, 19)
 
 
-        ' Takes the first four characters of the byte count rather than dividing, so 8589934592
-        ' bytes shows as "8589 MB".
-        ramcuter = Mid(ramcounter, 1, 4)
+        ' Divides the byte count by 1024 * 1024, so 8589934592 bytes shows as "8192 MB".
+        ramcuter = ramcounter \ 1048576
 
 
         compilertext.Text = extraer

@@ -43,7 +43,7 @@ Public Class FormTests
                              End Function), "the Info window did not fill itself")
             Dim computer As New Microsoft.VisualBasic.Devices.ComputerInfo()
             Assert.Equal(computer.OSFullName, info.Controls("a").Text)
-            Assert.Equal(computer.TotalPhysicalMemory.ToString().Substring(0, 4) & " MB", info.Controls("RAMT").Text)
+            Assert.Equal((computer.TotalPhysicalMemory \ 1048576) & " MB", info.Controls("RAMT").Text)
             Assert.EndsWith(" %", info.Controls("cpulbl").Text)
             Assert.EndsWith(" %", info.Controls("RAMP").Text)
             info.Close()
