@@ -52,10 +52,10 @@ Public Class Form2
         cpucountermath = mathcpu.Text
 
 
-        ' Keeps only the first two characters of the value text, so "37.51" shows as "37".
-        cpucuter = Mid(cpucountermath, 1, 2)
+        ' Keeps only the whole part of the value, so "37.51" shows as "37".
+        cpucuter = Int(cpucountermath)
 
-        rampcuter = Mid(rampcounter, 1, 2)
+        rampcuter = Int(rampcounter)
 
         cpulbl.Text = cpucuter & " %"
 
