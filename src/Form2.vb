@@ -85,7 +85,7 @@ Public Class Form2
             End If
 
 
-            If compilertext.Text = "Microsoft Windows 8.1" Then
+            If Mid(cadena, 1, 21) = "Microsoft Windows 8.1" Then
 
                 PicOS.Image = My.Resources.POSWIN81
 
