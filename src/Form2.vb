@@ -61,7 +61,9 @@ Public Class Form2
 
         RAMP.Text = rampcuter & " %"
 
-        ' With no match, the previous image stays.
+        ' The OS does not change while the program runs, so its picture is loaded once rather than
+        ' on every tick; with no match, none is shown.
+        If PicOS.Image IsNot Nothing Then Exit Sub
         Try
 
             If compilertext.Text = "Microsoft Windows XP" Then
