@@ -5,46 +5,33 @@
 Public Class Form1
 
     Private Sub ActivarToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ActivarToolStripMenuItem.Click
-        Dim objeto = "cmd.exe "
-
         ' Style 2 opens the process minimized with focus. The menu text marks this as an admin
         ' action, so it needs an elevated process to take effect.
         Shell("powercfg.exe /hibernate on", 2)
     End Sub
 
     Private Sub DesactivarToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DesactivarToolStripMenuItem.Click
-        Dim objeto = "cmd.exe "
-
         Shell("powercfg.exe /hibernate off", 2)
     End Sub
 
     Private Sub ApagarToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ApagarToolStripMenuItem.Click
-        Dim objeto = "cmd.exe "
-
         ' /t 0 gives no delay, so other programs get no grace period.
         Shell("shutdown /s /t 0", 2)
     End Sub
 
     Private Sub ReiniciarToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ReiniciarToolStripMenuItem.Click
-        Dim objeto = "cmd.exe "
-
         Shell("shutdown /r /t 0", 2)
     End Sub
 
     Private Sub CerrarSeccionToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CerrarSeccionToolStripMenuItem.Click
-        Dim objeto = "cmd.exe "
-
         Shell("shutdown /l", 2)
     End Sub
 
     Private Sub HibernarToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles HibernarToolStripMenuItem1.Click
-        Dim objeto = "cmd.exe "
-
         Shell("shutdown /h", 2)
     End Sub
 
     Private Sub LimpiezaNormalToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LimpiezaNormalToolStripMenuItem.Click
-        Dim objeto = "cmd.exe"
         ' Shell does not wait, so both runs may overlap in any order.
         Shell("EmptyStandbyList.exe modifiedpagelist", 2)
         Shell("EmptyStandbyList.exe standbylist", 2)
@@ -52,12 +39,10 @@ Public Class Form1
     End Sub
 
     Private Sub LimpiezaAvanzadaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LimpiezaAvanzadaToolStripMenuItem.Click
-        Dim objeto = "cmd.exe"
         Shell("EmptyStandbyList.exe workingsets", 2)
     End Sub
 
     Private Sub LimpiezaCompletaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LimpiezaCompletaToolStripMenuItem.Click
-        Dim objeto = "cmd.exe"
         Shell("EmptyStandbyList.exe workingsets", 2)
         Shell("EmptyStandbyList.exe modifiedpagelist", 2)
         Shell("EmptyStandbyList.exe standbylist", 2)
