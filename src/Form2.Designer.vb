@@ -28,8 +28,8 @@ Partial Class Form2
         Me.Label60 = New System.Windows.Forms.Label()
         Me.Label30 = New System.Windows.Forms.Label()
         Me.Label29 = New System.Windows.Forms.Label()
-        Me.c = New System.Windows.Forms.Label()
-        Me.a = New System.Windows.Forms.Label()
+        Me.osversionlbl = New System.Windows.Forms.Label()
+        Me.osnamelbl = New System.Windows.Forms.Label()
         Me.Label28 = New System.Windows.Forms.Label()
         Me.RAMU = New System.Windows.Forms.Label()
         Me.Label26 = New System.Windows.Forms.Label()
@@ -40,7 +40,7 @@ Partial Class Form2
         Me.cpulbl = New System.Windows.Forms.Label()
         Me.Label59 = New System.Windows.Forms.Label()
         Me.Label31 = New System.Windows.Forms.Label()
-        Me.b = New System.Windows.Forms.Label()
+        Me.osplatformlbl = New System.Windows.Forms.Label()
         Me.compilertext2 = New System.Windows.Forms.Label()
         Me.compilertext = New System.Windows.Forms.Label()
         Me.rarram = New System.Windows.Forms.Label()
@@ -91,23 +91,23 @@ Partial Class Form2
         Me.Label29.TabIndex = 101
         Me.Label29.Text = "Sistema Instalado:"
         '
-        'c
+        'osversionlbl
         '
-        Me.c.AutoSize = True
-        Me.c.Location = New System.Drawing.Point(5, 98)
-        Me.c.Name = "c"
-        Me.c.Size = New System.Drawing.Size(48, 13)
-        Me.c.TabIndex = 100
-        Me.c.Text = "espere..."
+        Me.osversionlbl.AutoSize = True
+        Me.osversionlbl.Location = New System.Drawing.Point(5, 98)
+        Me.osversionlbl.Name = "osversionlbl"
+        Me.osversionlbl.Size = New System.Drawing.Size(48, 13)
+        Me.osversionlbl.TabIndex = 100
+        Me.osversionlbl.Text = "espere..."
         '
-        'a
+        'osnamelbl
         '
-        Me.a.AutoSize = True
-        Me.a.Location = New System.Drawing.Point(5, 54)
-        Me.a.Name = "a"
-        Me.a.Size = New System.Drawing.Size(48, 13)
-        Me.a.TabIndex = 99
-        Me.a.Text = "espere..."
+        Me.osnamelbl.AutoSize = True
+        Me.osnamelbl.Location = New System.Drawing.Point(5, 54)
+        Me.osnamelbl.Name = "osnamelbl"
+        Me.osnamelbl.Size = New System.Drawing.Size(48, 13)
+        Me.osnamelbl.TabIndex = 99
+        Me.osnamelbl.Text = "espere..."
         '
         'Label28
         '
@@ -195,14 +195,14 @@ Partial Class Form2
         Me.Label31.TabIndex = 107
         Me.Label31.Text = "OS base:"
         '
-        'b
+        'osplatformlbl
         '
-        Me.b.AutoSize = True
-        Me.b.Location = New System.Drawing.Point(60, 120)
-        Me.b.Name = "b"
-        Me.b.Size = New System.Drawing.Size(48, 13)
-        Me.b.TabIndex = 106
-        Me.b.Text = "espere..."
+        Me.osplatformlbl.AutoSize = True
+        Me.osplatformlbl.Location = New System.Drawing.Point(60, 120)
+        Me.osplatformlbl.Name = "osplatformlbl"
+        Me.osplatformlbl.Size = New System.Drawing.Size(48, 13)
+        Me.osplatformlbl.TabIndex = 106
+        Me.osplatformlbl.Text = "espere..."
         '
         'compilertext2
         '
@@ -279,13 +279,13 @@ Partial Class Form2
         Me.Controls.Add(Me.cpulbl)
         Me.Controls.Add(Me.Label59)
         Me.Controls.Add(Me.Label31)
-        Me.Controls.Add(Me.b)
+        Me.Controls.Add(Me.osplatformlbl)
         Me.Controls.Add(Me.RAMP)
         Me.Controls.Add(Me.Label60)
         Me.Controls.Add(Me.Label30)
         Me.Controls.Add(Me.Label29)
-        Me.Controls.Add(Me.c)
-        Me.Controls.Add(Me.a)
+        Me.Controls.Add(Me.osversionlbl)
+        Me.Controls.Add(Me.osnamelbl)
         Me.Controls.Add(Me.Label28)
         Me.Controls.Add(Me.RAMU)
         Me.Controls.Add(Me.Label26)
@@ -314,8 +314,8 @@ Partial Class Form2
     Friend WithEvents PicOS As System.Windows.Forms.PictureBox
     Friend WithEvents Label30 As System.Windows.Forms.Label
     Friend WithEvents Label29 As System.Windows.Forms.Label
-    Friend WithEvents c As System.Windows.Forms.Label
-    Friend WithEvents a As System.Windows.Forms.Label
+    Friend WithEvents osversionlbl As System.Windows.Forms.Label
+    Friend WithEvents osnamelbl As System.Windows.Forms.Label
     Friend WithEvents Label28 As System.Windows.Forms.Label
     Friend WithEvents RAMU As System.Windows.Forms.Label
     Friend WithEvents Label26 As System.Windows.Forms.Label
@@ -325,7 +325,7 @@ Partial Class Form2
     Friend WithEvents cpulbl As System.Windows.Forms.Label
     Friend WithEvents Label59 As System.Windows.Forms.Label
     Friend WithEvents Label31 As System.Windows.Forms.Label
-    Friend WithEvents b As System.Windows.Forms.Label
+    Friend WithEvents osplatformlbl As System.Windows.Forms.Label
     Friend WithEvents compilertext2 As System.Windows.Forms.Label
     Friend WithEvents compilertext As System.Windows.Forms.Label
     Friend WithEvents rarram As System.Windows.Forms.Label

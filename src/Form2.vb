@@ -18,11 +18,11 @@ Public Class Form2
 
         RAMU.Text = RAMcount.NextValue & " MB"
 
-        a.Text = My.Computer.Info.OSFullName
-        b.Text = My.Computer.Info.OSPlatform
-        c.Text = My.Computer.Info.OSVersion
+        osnamelbl.Text = My.Computer.Info.OSFullName
+        osplatformlbl.Text = My.Computer.Info.OSPlatform
+        osversionlbl.Text = My.Computer.Info.OSVersion
 
-        cadena = a.Text
+        cadena = osnamelbl.Text
 
         ramcounter = rarram.Text
 

@@ -39,10 +39,10 @@ Public Class FormTests
             Dim info As Form = Nothing
             Assert.True(Pump(Function()
                                  info = Application.OpenForms("Form2")
-                                 Return info IsNot Nothing AndAlso info.Controls("a").Text <> "espere..."
+                                 Return info IsNot Nothing AndAlso info.Controls("osnamelbl").Text <> "espere..."
                              End Function), "the Info window did not fill itself")
             Dim computer As New Microsoft.VisualBasic.Devices.ComputerInfo()
-            Assert.Equal(computer.OSFullName, info.Controls("a").Text)
+            Assert.Equal(computer.OSFullName, info.Controls("osnamelbl").Text)
             Assert.Equal((computer.TotalPhysicalMemory \ 1048576) & " MB", info.Controls("RAMT").Text)
             Assert.EndsWith(" %", info.Controls("cpulbl").Text)
             Assert.EndsWith(" %", info.Controls("RAMP").Text)
