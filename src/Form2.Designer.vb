@@ -35,7 +35,7 @@ Partial Class Form2
         Me.Label26 = New System.Windows.Forms.Label()
         Me.RAMT = New System.Windows.Forms.Label()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.fasteraccess = New System.Windows.Forms.Timer(Me.components)
+        Me.refreshtimer = New System.Windows.Forms.Timer(Me.components)
         Me.PicOS = New System.Windows.Forms.PictureBox()
         Me.cpulbl = New System.Windows.Forms.Label()
         Me.Label59 = New System.Windows.Forms.Label()
@@ -154,10 +154,10 @@ Partial Class Form2
         Me.Label1.TabIndex = 94
         Me.Label1.Text = "RAM instalada:"
         '
-        'fasteraccess
+        'refreshtimer
         '
-        Me.fasteraccess.Enabled = True
-        Me.fasteraccess.Interval = 1000
+        Me.refreshtimer.Enabled = True
+        Me.refreshtimer.Interval = 1000
         '
         'PicOS
         '
@@ -321,7 +321,7 @@ Partial Class Form2
     Friend WithEvents Label26 As System.Windows.Forms.Label
     Friend WithEvents RAMT As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents fasteraccess As System.Windows.Forms.Timer
+    Friend WithEvents refreshtimer As System.Windows.Forms.Timer
     Friend WithEvents cpulbl As System.Windows.Forms.Label
     Friend WithEvents Label59 As System.Windows.Forms.Label
     Friend WithEvents Label31 As System.Windows.Forms.Label

@@ -12,7 +12,7 @@ Public Class Form2
 
     Dim cpucountermath As String
 
-    Private Sub fasteraccess_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fasteraccess.Tick
+    Private Sub refreshtimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles refreshtimer.Tick
 
         rarram.Text = My.Computer.Info.TotalPhysicalMemory
 
