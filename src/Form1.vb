@@ -5,8 +5,7 @@
 Public Class Form1
 
     Private Sub ActivarToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ActivarToolStripMenuItem.Click
-        ' The menu text marks this as an admin
-        ' action, so it needs an elevated process to take effect.
+        ' The menu text marks this as an admin action, so it needs an elevated process to take effect.
         Shell("powercfg.exe /hibernate on", AppWinStyle.MinimizedFocus)
     End Sub
 
